@@ -31,7 +31,7 @@ Partial Class Controls_UserProfile
         End Set
     End Property
 
-    Protected Sub page_Init(ByVal sender As Object, ByVal e As EventArgs)
+    Protected Sub page_Init(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Init
         Page.RegisterRequiresControlState(Me)
     End Sub
 
