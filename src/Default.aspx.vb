@@ -6,18 +6,10 @@ Public Class _Default
     Protected WithEvents btnSaveProfile As Button
     Protected lblResult As Label
 
-    Protected Sub btnSaveProfile1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveProfile1.Click
+    Protected Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveProfile1.Click, btnSaveProfile.Click
         lblResult.Text = "Not saved."
         If UserProfile1.myValidateProfile() Then
-            UserProfile1.SaveProfile1()
-            lblResult.Text = "Saved."
-        End If
-    End Sub
-
-    Protected Sub btnSaveProfile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveProfile.Click
-        lblResult.Text = "Not saved."
-        If UserProfile1.myValidateProfile() Then
-            UserProfile1.SaveProfile()
+            If sender Is btnSaveProfile1 Then UserProfile1.SaveProfile1() Else UserProfile1.SaveProfile()
             lblResult.Text = "Saved."
         End If
     End Sub
