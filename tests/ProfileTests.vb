@@ -5,7 +5,7 @@ Public Class ProfileTests
         Return "Default.aspx?username=" & Uri.EscapeDataString("bob ../" & Guid.NewGuid().ToString())
     End Function
 
-    ' Jobs 1 and 2: SaveProfile1 with ?username= saves that user's profile, and keeps it across the postback.
+    ' SaveProfile1 with ?username= saves that user's profile, and keeps it across the postback.
     <Fact>
     Public Sub SaveProfile1_SavesTheNamedUsersProfile()
         Dim url As String = NamedUrl()
@@ -22,7 +22,7 @@ Public Class ProfileTests
         Assert.Equal("", admin.Value("txtFName"))
     End Sub
 
-    ' Jobs 1 and 2: without ?username= the visitor's own profile is saved, and only they see it.
+    ' Without ?username=, SaveProfile1 saves the visitor's own profile, and only they see it.
     <Fact>
     Public Sub SaveProfile1_SavesTheVisitorsOwnProfile()
         Dim visitor As New Visitor
@@ -35,7 +35,7 @@ Public Class ProfileTests
         Assert.Equal("", other.Value("txtLName"))
     End Sub
 
-    ' Job 3: SaveProfile saves the profile of the user named in ?username=.
+    ' SaveProfile saves the profile of the user named in ?username=.
     <Fact>
     Public Sub SaveProfile_SavesTheQueryStringUsersProfile()
         Dim url As String = NamedUrl()
@@ -47,7 +47,7 @@ Public Class ProfileTests
         Assert.Equal("ann@example.org", other.Value("txtEmail"))
     End Sub
 
-    ' Job 4: a save with an empty field is refused, and the page names the field.
+    ' A save with an empty field is refused, and the page names the field.
     <Fact>
     Public Sub EmptyFirstName_IsRefused()
         Dim url As String = NamedUrl()
